@@ -4,17 +4,18 @@
 Namespace OpenNETCF.Net.NetworkInformation
     Public Class NetworkInterface
         Private ReadOnly adapter As System.Net.NetworkInformation.NetworkInterface
-        Private ReadOnly ipv4 As System.Net.NetworkInformation.UnicastIPAddressInformation
 
         Private Sub New(ByVal adapter As System.Net.NetworkInformation.NetworkInterface)
             Me.adapter = adapter
-            For Each address As System.Net.NetworkInformation.UnicastIPAddressInformation In adapter.GetIPProperties().UnicastAddresses
-                If address.Address.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork Then
-                    ipv4 = address
-                    Exit For
-                End If
-            Next
         End Sub
+
+        ''' <summary>The adapter's first IPv4 unicast address, or Nothing where it has none.</summary>
+        Private Function FirstIPv4() As System.Net.NetworkInformation.UnicastIPAddressInformation
+            For Each address As System.Net.NetworkInformation.UnicastIPAddressInformation In adapter.GetIPProperties().UnicastAddresses
+                If address.Address.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork Then Return address
+            Next
+            Return Nothing
+        End Function
 
         Public Shared Function GetAllNetworkInterfaces() As NetworkInterface()
             Return Array.ConvertAll(System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces(), Function(a) New NetworkInterface(a))
@@ -53,6 +54,7 @@ Namespace OpenNETCF.Net.NetworkInformation
         ''' <summary>The first IPv4 unicast address, or 0.0.0.0 where the adapter has none.</summary>
         Public ReadOnly Property CurrentIpAddress() As System.Net.IPAddress
             Get
+                Dim ipv4 = FirstIPv4()
                 If ipv4 Is Nothing Then Return System.Net.IPAddress.Any
                 Return ipv4.Address
             End Get
@@ -61,6 +63,7 @@ Namespace OpenNETCF.Net.NetworkInformation
         ''' <summary>The mask of that address, or 0.0.0.0 where the adapter has none.</summary>
         Public ReadOnly Property CurrentSubnetMask() As System.Net.IPAddress
             Get
+                Dim ipv4 = FirstIPv4()
                 If ipv4 Is Nothing Then Return System.Net.IPAddress.Any
                 Return ipv4.IPv4Mask
             End Get
